@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents سفیدToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents سفیدToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents سیاهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents خاکستریToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents زردToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents آبیToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents بنفشToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents سبزToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents رنگنوشتههاToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents سفیدToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents سیاهToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents خاکستریToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents زردToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents آبیToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents قرمزToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents بنفشToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents سبزToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents دربارهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents قرمزToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents تغییررنگزمینهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents تغییررنگنوشتههاToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents دربارهToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents خروجToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents سفیدToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents سیاهToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents سبزToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents بنفشToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents قرمزToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents آبیToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents زردToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents بدونزمینهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents بدونزمینهToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents سفیدToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents سیاهToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+End Class
