@@ -266,6 +266,13 @@ Partial Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' The menu's last item closes the main form, which ends the program.
+    ''' </summary>
+    Private Sub خروجToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles خروجToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
 
 
 End Class

@@ -18,5 +18,20 @@ Partial Public Class Form1
         End If
     End Sub
 
+    ''' <summary>
+    ''' Grabbing the window or a label stores where the window's corner lies from the cursor, so
+    ''' the MouseMove handlers keep the grabbed point under it.
+    ''' </summary>
+    Private Sub me_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, Label1.MouseDown, Label2.MouseDown, Label3.MouseDown, Label4.MouseDown, Label5.MouseDown, Label6.MouseDown, Label7.MouseDown, Label8.MouseDown, Label9.MouseDown
+        mouseOffset = New Point(Me.Location.X - Control.MousePosition.X, Me.Location.Y - Control.MousePosition.Y)
+    End Sub
+
+    ''' <summary>
+    ''' Hovering the tray icon shows the day, month and year line that the tick writes.
+    ''' </summary>
+    Private Sub NotifyIcon1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseMove
+        NotifyIcon1.Text = Label7.Text
+    End Sub
+
 
 End Class

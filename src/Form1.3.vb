@@ -58,6 +58,8 @@ Partial Public Class Form1
         ' through Val.
         While Not EOF(8) And Not EOF(9)
             SetDesktopLocation(CInt(Val(LineInput(8))), CInt(Val(LineInput(9))))
+            ' Mono centres a CenterScreen form after Load, which would undo the saved position.
+            StartPosition = FormStartPosition.Manual
         End While
         FileClose(8)
         FileClose(9)

@@ -210,6 +210,35 @@ Public Class Form1Tests
         Assert.True(Forms.Form3.Visible)
     End Sub
 
+    <Fact>
+    Public Sub DragMovesTheWindowWithTheCursorAndIsRestored()
+        Dim form = Start()
+        Dim before = form.Location
+        Cursor.Position = New Point(before.X + 40, before.Y + 40)
+        Raise(form.Label5, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 40, 40, 0))
+        Cursor.Position = New Point(before.X + 70, before.Y + 60)
+        Raise(form.Label5, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 70, 60, 0))
+        Assert.Equal(New Point(before.X + 30, before.Y + 20), form.Location)
+        Raise(form.Label5, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 70, 60, 0))
+        Assert.Equal(form.Location.X, CInt(LastLine("LocationX.sor")))
+        Assert.Equal(form.Location.Y, CInt(LastLine("LocationY.sor")))
+        Assert.Equal(form.Location, Start().Location)
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheProgramsForm()
+        Dim form = Start()
+        form.خروجToolStripMenuItem.PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub HoveringTheTrayIconShowsTheDateLine()
+        Dim form = Start()
+        Tick(form)
+        Raise(form.NotifyIcon1, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 0, 0, 0))
+        Assert.Equal(form.Label7.Text, form.NotifyIcon1.Text)
+    End Sub
 End Class
 
 ''' <summary>
