@@ -142,11 +142,11 @@ Partial Public Class Form1
                     shomarerooz = "23 "
                 Case 12, 42, 72, 102, 133, 164, 195, 226, 257, 288, 318, 348
                     shomarerooz = "24 "
-                Case 13, 43, 73, 103, 134, 165, 196, 227, 258, 289, 319, 351
+                Case 13, 43, 73, 103, 134, 165, 196, 227, 258, 289, 319, 349
                     shomarerooz = "25 "
                 Case 14, 44, 74, 104, 135, 166, 197, 228, 259, 290, 320, 350
                     shomarerooz = "26 "
-                Case 15, 45, 75, 105, 136, 167, 198, 229, 260, 291, 321
+                Case 15, 45, 75, 105, 136, 167, 198, 229, 260, 291, 321, 351
                     shomarerooz = "27 "
                 Case 16, 46, 76, 106, 137, 168, 199, 230, 261, 292, 322, 352
                     shomarerooz = "28 "
@@ -202,7 +202,7 @@ Partial Public Class Form1
         Else
             ' Else branch, which covers every year whose Year Mod 4 is not 1.
             Select Case Today.DayOfYear
-                Case 79 To 110
+                Case 80 To 110
                     chahar = "01"
                 Case 111 To 141
                     chahar = "02"
@@ -220,13 +220,13 @@ Partial Public Class Form1
                     chahar = "08"
                 Case 326 To 355
                     chahar = "09"
-                Case 356 To 365
+                Case 356 To 366
                     chahar = "10"
-                Case 1 To 19
+                Case 1 To 20
                     chahar = "10"
-                Case 20 To 49
+                Case 21 To 50
                     chahar = "11"
-                Case 50 To 78
+                Case 51 To 79
                     chahar = "12"
 
             End Select
@@ -252,7 +252,7 @@ Partial Public Class Form1
                     shomarerooz = "09 "
                 Case 29, 59, 88, 119, 150, 181, 212, 243, 274, 304, 334, 364
                     shomarerooz = "10"
-                Case 0, 30, 60, 89, 120, 151, 182, 213, 244, 275, 305, 335
+                Case 0, 30, 60, 89, 120, 151, 182, 213, 244, 275, 305, 335, 365
                     shomarerooz = "11"
                 Case 1, 31, 61, 90, 121, 152, 183, 214, 245, 276, 306, 336
                     shomarerooz = "12"
@@ -280,11 +280,11 @@ Partial Public Class Form1
                     shomarerooz = "23 "
                 Case 13, 43, 73, 102, 133, 164, 195, 226, 257, 288, 318, 348
                     shomarerooz = "24 "
-                Case 14, 44, 74, 103, 134, 165, 196, 227, 258, 289, 319, 351
+                Case 14, 44, 74, 103, 134, 165, 196, 227, 258, 289, 319, 349
                     shomarerooz = "25 "
                 Case 15, 45, 75, 104, 135, 166, 197, 228, 259, 290, 320, 350
                     shomarerooz = "26 "
-                Case 16, 46, 76, 105, 136, 167, 198, 229, 260, 291, 321
+                Case 16, 46, 76, 105, 136, 167, 198, 229, 260, 291, 321, 351
                     shomarerooz = "27 "
                 Case 17, 47, 77, 106, 137, 168, 199, 230, 261, 292, 322, 352
                     shomarerooz = "28 "
@@ -483,10 +483,11 @@ Partial Public Class Form1
                     Label3.Text = "آبان"
                 Case 320 To 349
                     Label3.Text = "آذر"
-                ' In this branch Dey covers 1 to 14 and 350 to 365, so 14 + 16 = 30 days.
+                ' In this branch Dey covers 1 to 14 and 350 to 365, so 14 + 16 = 30 days; a leap
+                ' year's 366 is Dey too, and the next year (Mod 4 = 1) ends Dey at 13.
                 Case 1 To 14
                     Label3.Text = "دی"
-                Case 350 To 365
+                Case 350 To 366
                     Label3.Text = "دی"
                 Case 15 To 44
                     Label3.Text = "بهمن"
@@ -530,7 +531,7 @@ Partial Public Class Form1
                     Label4.Text = "دی به مهر"
                 Case 29, 59, 94, 124, 154, 184, 214, 244, 274, 304, 334, 364
                     Label4.Text = "مهر"
-                Case 0, 30, 60, 95, 125, 155, 185, 215, 245, 275, 305, 335
+                Case 0, 30, 60, 95, 125, 155, 185, 215, 245, 275, 305, 335, 365
                     Label4.Text = "سروش"
                 Case 1, 31, 61, 96, 126, 156, 186, 216, 246, 276, 306, 336
                     Label4.Text = "رشن"
@@ -627,7 +628,7 @@ Partial Public Class Form1
         Else
 
             Select Case Today.DayOfYear
-                Case 1, 2, 3, 4, 365
+                Case 1, 2, 3, 4, 365, 366
                     namemaheena1 = "گاهان بار میدیاریم گاه"
                 Case 30
                     namemaheena1 = "جشن سده- تعطیل زرتشتیان"
@@ -1166,7 +1167,7 @@ Partial Public Class Form1
                     namemaheena = "10"
                     namerooz = "10"
 
-                Case 350 To 365
+                Case 350 To 366
                     namemaheena = "10"
                     namerooz = "10"
 
@@ -1216,7 +1217,7 @@ Partial Public Class Form1
                     namehariena = "15 "
                 Case 29, 59, 94, 124, 154, 184, 214, 244, 274, 304, 334, 364
                     namehariena = "16"
-                Case 0, 30, 60, 95, 125, 155, 185, 215, 245, 275, 305, 335
+                Case 0, 30, 60, 95, 125, 155, 185, 215, 245, 275, 305, 335, 365
                     namehariena = "17 "
                 Case 1, 31, 61, 96, 126, 156, 186, 216, 246, 276, 306, 336
                     namehariena = "18 "

@@ -116,6 +116,22 @@ Public Class Form1Tests
         Assert.Equal("210x210", shown("Size"))
     End Sub
 
+    <Theory>
+    <InlineData("2025-12-16", "اورمزد")>
+    <InlineData("2026-12-16", "اورمزد")>
+    <InlineData("2026-12-18", "اَردیبهشت")>
+    <InlineData("2026-01-20", "خورداد")>
+    <InlineData("2026-02-19", "خورداد")>
+    <InlineData("2026-03-20", "وهیشتوایش")>
+    <InlineData("2024-12-31", "سروش")>
+    Public Sub TickShowsTheDatesAtTheTablesEdges(day As String, dayName As String)
+        Dim shownDay = Date.Parse(day, CultureInfo.InvariantCulture)
+        Dim shown = TickOn(shownDay)
+        AssertHijri(shown("Label9"), shownDay)
+        AssertZoroastrian(shown("Label5"), shownDay)
+        Assert.Equal(dayName, shown("Label4"))
+    End Sub
+
     <Fact>
     Public Sub LanguageSwitchesTheTextsAndComesBackAtStart()
         Dim form = Start()
