@@ -120,6 +120,8 @@ Partial Class Form1
         '
         'PersianToolStripMenuItem
         '
+        Me.PersianToolStripMenuItem.Checked = True
+        Me.PersianToolStripMenuItem.CheckState = System.Windows.Forms.CheckState.Checked
         Me.PersianToolStripMenuItem.Name = "PersianToolStripMenuItem"
         Me.PersianToolStripMenuItem.Size = New System.Drawing.Size(160, 22)
         Me.PersianToolStripMenuItem.Text = "Persian  پارسی"

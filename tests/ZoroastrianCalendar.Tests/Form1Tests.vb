@@ -188,6 +188,33 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub FontChosenOnAFirstStartStaysAndIsSavedAsPersian()
+        Dim settings = Global.ZoroastrianCalendar.My.MySettings.Default
+        Dim persian = settings.FAUserFont, english = settings.ENUserFont
+        ' Once the font dialog is open, its font list picks the serif family and OK is pressed.
+        Dim pressOk As EventHandler = Nothing
+        pressOk = Sub()
+                      Dim dialog = Application.OpenForms.Cast(Of Form)().First(Function(open) open.Modal)
+                      RemoveHandler Application.Idle, pressOk
+                      dialog.Controls.OfType(Of ListBox)().First(Function(list) list.Items.Contains(FontFamily.GenericSerif.Name)).SelectedItem = FontFamily.GenericSerif.Name
+                      dialog.AcceptButton.PerformClick()
+                  End Sub
+        Try
+            Dim form = Start()
+            AddHandler Application.Idle, pressOk
+            form.خامهToolStripMenuItem.PerformClick()
+            Tick(form)
+            Assert.Equal(FontFamily.GenericSerif.Name, form.Label5.Font.Name)
+            Assert.Same(settings.FAUserFont, form.Label5.Font)
+        Finally
+            RemoveHandler Application.Idle, pressOk
+            settings.FAUserFont = persian
+            settings.ENUserFont = english
+            settings.Save()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SettingsCheckBoxHidesItsRowAndIsRestored()
         Dim form = Start()
         form.تنظیماتToolStripMenuItem.PerformClick()
