@@ -1318,8 +1318,7 @@ Partial Public Class Form1
             Label6.RightToLeft = RightToLeft.No
             ' Each case must match, character for character, the Persian text set into Label6
             ' above, including the tatweel stretching and the spaces. If one of those literals is
-            ' edited without the matching case here, English shows an empty feast row. The Nowruz
-            ' strings have no case here, so they fall to Case Else and also come out empty.
+            ' edited without the matching case here, English shows an empty feast row.
             Select Case Label6.Text
                 Case "نـَبــُر"
                     namerooze = "Nabor"
@@ -1347,6 +1346,10 @@ Partial Public Class Form1
                     namerooze = "Nabor" & vbCrLf & "Bahmangan"
                 Case "اسپندگان"
                     namerooze = "Esphandgan"
+                Case "نوروز", "نوروز "
+                    namerooze = "Nowruz"
+                Case "نوروز - نـَبـُر"
+                    namerooze = "Nabor" & vbCrLf & "Nowruz"
                 Case Else
                     namerooze = ""
             End Select

@@ -133,6 +133,12 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub TickShowsNowruzInEnglish()
+        IO.File.WriteAllLines("lang.sor", {"English"})
+        Assert.Equal("Nowruz", TickOn(#3/21/2026#)("Label6"))
+    End Sub
+
+    <Fact>
     Public Sub LanguageSwitchesTheTextsAndComesBackAtStart()
         Dim form = Start()
         form.EnglishToolStripMenuItem.PerformClick()
