@@ -18,7 +18,7 @@ Partial Public Class Form1
         FileOpen(7, "lang.sor", OpenMode.Append, OpenAccess.ReadWrite)
         PrintLine(7, "Persian")
         FileClose(7)
-        ' Right-to-left reading order is set for Label1 through Label10 to suit Persian text.
+        ' Right-to-left reading order is set for Label1 through Label11 to suit Persian text.
         Label1.RightToLeft = Windows.Forms.RightToLeft.Yes
         Label2.RightToLeft = Windows.Forms.RightToLeft.Yes
         Label3.RightToLeft = Windows.Forms.RightToLeft.Yes
@@ -29,6 +29,7 @@ Partial Public Class Form1
         Label8.RightToLeft = Windows.Forms.RightToLeft.Yes
         Label9.RightToLeft = Windows.Forms.RightToLeft.Yes
         Label10.RightToLeft = Windows.Forms.RightToLeft.Yes
+        Label11.RightToLeft = Windows.Forms.RightToLeft.Yes
     End Sub
 
     Private Sub EnglishToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EnglishToolStripMenuItem.Click
