@@ -1,7 +1,7 @@
 Namespace My
 
-    'User settings: the label font chosen for each language (Form1.15.vb saves them, Form1_Load
-    'and the tick read them back).
+    'User settings: the label font chosen for each language (Form1.MenusAndMouseUp.vb saves
+    'them, Form1_Load and the tick read them back).
     Partial Friend NotInheritable Class MySettings
         Inherits Global.System.Configuration.ApplicationSettingsBase
 
