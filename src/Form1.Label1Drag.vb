@@ -1,6 +1,3 @@
-Imports Microsoft.Win32
-Imports System.Security.Permissions
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -1,11 +1,3 @@
-Imports System.Drawing.Drawing2D
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement.Button
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement.ComboBox
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement.Menu
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement.ProgressBar
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement.Rebar
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement.Tab
-
 Partial Class Form1
     Inherits System.Windows.Forms.Form
 

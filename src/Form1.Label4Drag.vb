@@ -1,11 +1,6 @@
-Imports System.Drawing.Drawing2D
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region "move form"
-
-#End Region
 #Region "Events"
 
     Private Sub Label4_MouseMove1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label4.MouseMove

@@ -1,6 +1,4 @@
 Option Explicit On
-Imports System.Net, System.IO, System.Xml
-Imports System.Net.NetworkInformation
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form

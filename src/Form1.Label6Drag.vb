@@ -12,7 +12,6 @@ Partial Public Class Form1
             mousePos.Offset(mouseOffset.X, mouseOffset.Y)
             Location = mousePos
         End If
-        Dim ziarat2400 As Point
     End Sub
 
 End Class

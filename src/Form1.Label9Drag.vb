@@ -1,4 +1,3 @@
-Imports System.Drawing.Drawing2D
 Partial Public Class Form1
     Inherits Form
 

@@ -1302,8 +1302,6 @@ Partial Public Class Form1
         Dim namehar, nameroozfa As String
         namehar = ""
         nameroozfa = ""
-        namehar = ""
-        nameroozfa = ""
         namerooze = ""
 
         ' Translates Label6, Label3 and Label4 into Latin spellings and switches the menu, about
