@@ -3,7 +3,7 @@ Partial Public Class Form1
 
     Public WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
 
-    Private Sub me_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         ' Only left-button drags move the window; other buttons and plain hovering do nothing.
         If (e.Button = Windows.Forms.MouseButtons.Left) Then
             ' Screen coordinates are used because e.Location is relative to the form and shifts as
@@ -20,7 +20,7 @@ Partial Public Class Form1
     ''' Grabbing the window or a label stores where the window's corner lies from the cursor, so
     ''' the MouseMove handlers keep the grabbed point under it.
     ''' </summary>
-    Private Sub me_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, Label1.MouseDown, Label2.MouseDown, Label3.MouseDown, Label4.MouseDown, Label5.MouseDown, Label6.MouseDown, Label7.MouseDown, Label8.MouseDown, Label9.MouseDown
+    Private Sub Form1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, Label1.MouseDown, Label2.MouseDown, Label3.MouseDown, Label4.MouseDown, Label5.MouseDown, Label6.MouseDown, Label7.MouseDown, Label8.MouseDown, Label9.MouseDown
         mouseOffset = New Point(Me.Location.X - Control.MousePosition.X, Me.Location.Y - Control.MousePosition.Y)
     End Sub
 

@@ -4,7 +4,7 @@ Partial Class Form1
 
     'Drag Form By hold its Top part
 
-    Private Sub Label2_MouseMove1(sender As Object, e As MouseEventArgs) Handles Label2.MouseMove
+    Private Sub Label2_MouseMove(sender As Object, e As MouseEventArgs) Handles Label2.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             ' MousePosition is in screen coordinates, which is what Location uses for a top-level
             ' form, so no conversion is needed.

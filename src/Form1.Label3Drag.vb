@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Label3_MouseMove1(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Label3.MouseMove
+    Private Sub Label3_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Label3.MouseMove
         If e.Button = MouseButtons.Left Then
             Dim mousePos As Point
             mousePos = MousePosition

@@ -3,7 +3,7 @@ Partial Public Class Form1
 
 #Region "Events"
 
-    Private Sub Label4_MouseMove1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label4.MouseMove
+    Private Sub Label4_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label4.MouseMove
         If e.Button = Windows.Forms.MouseButtons.Left Then
             Dim p As Point = MousePosition
             ' MousePosition is in screen coordinates; adding the stored offset keeps the form's

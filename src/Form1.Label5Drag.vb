@@ -3,7 +3,7 @@ Option Explicit On
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub Label5_MouseMove1(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Label5.MouseMove
+    Private Sub Label5_MouseMove(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles Label5.MouseMove
         Dim mousePos As Point
         If e.Button = Windows.Forms.MouseButtons.Left Then
             mousePos = Control.MousePosition

@@ -2,7 +2,7 @@ Partial Public Class Form1
   Inherits Form
 
 
-  Private Sub Label7_MouseMove1(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Label7.MouseMove
+  Private Sub Label7_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Label7.MouseMove
     If e.Button = Windows.Forms.MouseButtons.Left Then
 
       ' MousePosition is in screen coordinates, the same space as the form's Location.

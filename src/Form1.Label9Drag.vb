@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits Form
 
-    Private Sub Label9_MouseMove1(sender As Object, e As MouseEventArgs) Handles Label9.MouseMove
+    Private Sub Label9_MouseMove(sender As Object, e As MouseEventArgs) Handles Label9.MouseMove
         If (e.Button = Windows.Forms.MouseButtons.Left) Then
             ' MousePosition is in screen coordinates, the same space as this top-level form's
             ' Location.
