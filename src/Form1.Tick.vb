@@ -7,52 +7,51 @@ Partial Public Class Form1
     ''' two table sets.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        Dim aa As Integer
+        Dim fullHeight As Integer
         Dim nabor As String
-        Dim malef As String
-        Dim Chaharom As String = ""
-        Dim namerooz As String
-        Dim namehari As String
-        Dim namehariena As String
-        Dim namemaheena As String
-        Dim namerooze As String
-        ' The Integer 1 is converted to the string "1". It stays only if no case below matches
-        ' today's day. The same holds for shomarerooz and for namemaheena and namehariena further
-        ' down.
-        Dim chahar As String = 1
+        Dim feast As String
+        Dim planetaryDay As String = ""
+        Dim zoroastrianMonthEnglish As String
+        Dim weekdayPersian As String
+        Dim zoroastrianDay As String
+        Dim zoroastrianMonth As String
+        Dim feastEnglish As String
+        ' "1" stays only if no case below matches today's day. The same holds for hijriDay and
+        ' for zoroastrianMonth and zoroastrianDay further down.
+        Dim hijriMonth As String = "1"
 
-        Dim shomarerooz As String = 1
+        Dim hijriDay As String = "1"
         nabor = ""
-        malef = ""
-        namehari = ""
+        feast = ""
+        weekdayPersian = ""
         'گاهشمار روزانه
         Select Case Today.DayOfWeek
             Case DayOfWeek.Monday
-                Chaharom = "مهشید "
-                namehari = "(دوشنبه)"
+                planetaryDay = "مهشید "
+                weekdayPersian = "(دوشنبه)"
             Case DayOfWeek.Tuesday
-                namehari = "(سه شنبه)"
-                Chaharom = "بهرام شید"
+                weekdayPersian = "(سه شنبه)"
+                planetaryDay = "بهرام شید"
             Case DayOfWeek.Wednesday
-                namehari = "(چهارشنبه)"
-                Chaharom = "تیرشید "
+                weekdayPersian = "(چهارشنبه)"
+                planetaryDay = "تیرشید "
             Case DayOfWeek.Thursday
-                namehari = "(پنجشنبه)"
-                Chaharom = "اورمزد شید"
+                weekdayPersian = "(پنجشنبه)"
+                planetaryDay = "اورمزد شید"
             Case DayOfWeek.Friday
-                namehari = "(آدینه)"
-                Chaharom = "ناهید شید"
+                weekdayPersian = "(آدینه)"
+                planetaryDay = "ناهید شید"
             Case DayOfWeek.Saturday
-                namehari = "(شنبه)"
-                Chaharom = "کیوان شید"
+                weekdayPersian = "(شنبه)"
+                planetaryDay = "کیوان شید"
             Case DayOfWeek.Sunday
-                namehari = "(یکشنبه)"
-                Chaharom = "مهر شید "
+                weekdayPersian = "(یکشنبه)"
+                planetaryDay = "مهر شید "
         End Select
         ' Label12 gets the weekday alone. Label10 gets both strings here and is written again in
         ' the language block below.
-        Label12.Text = namehari
-        Label10.Text = Chaharom & " " & namehari
+        Label12.Text = weekdayPersian
+        Label10.Text = planetaryDay & " " & weekdayPersian
         '''''''''''''''''''''''''''''''''''''گاه شمار زرتشتی
 
         If Today.Year Mod 4 = 1 Then
@@ -62,31 +61,31 @@ Partial Public Class Form1
             Select Case Today.DayOfYear
 
                 Case 80 To 110
-                    chahar = "01"
+                    hijriMonth = "01"
                 Case 111 To 141
-                    chahar = "02"
+                    hijriMonth = "02"
                 Case 142 To 172
-                    chahar = "03"
+                    hijriMonth = "03"
                 Case 173 To 203
-                    chahar = "04"
+                    hijriMonth = "04"
                 Case 204 To 234
-                    chahar = "05"
+                    hijriMonth = "05"
                 Case 235 To 265
-                    chahar = "06"
+                    hijriMonth = "06"
                 Case 266 To 295
-                    chahar = "07"
+                    hijriMonth = "07"
                 Case 296 To 325
-                    chahar = "08"
+                    hijriMonth = "08"
                 Case 326 To 355
-                    chahar = "09"
+                    hijriMonth = "09"
                 Case 356 To 366
-                    chahar = "10"
+                    hijriMonth = "10"
                 Case 1 To 19
-                    chahar = "10"
+                    hijriMonth = "10"
                 Case 20 To 49
-                    chahar = "11"
+                    hijriMonth = "11"
                 Case 50 To 79
-                    chahar = "12"
+                    hijriMonth = "12"
 
             End Select
 
@@ -95,67 +94,67 @@ Partial Public Class Form1
             ' text.
             Select Case Today.DayOfYear - 1
                 Case 19, 49, 79, 110, 141, 172, 203, 234, 265, 295, 325, 355
-                    shomarerooz = "01 "
+                    hijriDay = "01 "
                 Case 20, 50, 80, 111, 142, 173, 204, 235, 266, 296, 326, 356
-                    shomarerooz = "02 "
+                    hijriDay = "02 "
                 Case 21, 51, 81, 112, 143, 174, 205, 236, 267, 297, 327, 357
-                    shomarerooz = "03 "
+                    hijriDay = "03 "
                 Case 22, 52, 82, 113, 144, 175, 206, 237, 268, 298, 328, 358
-                    shomarerooz = "04 "
+                    hijriDay = "04 "
                 Case 23, 53, 83, 114, 145, 176, 207, 238, 269, 299, 329, 359
-                    shomarerooz = "05 "
+                    hijriDay = "05 "
                 Case 24, 54, 84, 115, 146, 177, 208, 239, 270, 300, 330, 360
-                    shomarerooz = "06 "
+                    hijriDay = "06 "
                 Case 25, 55, 85, 116, 147, 178, 209, 240, 271, 301, 331, 361
-                    shomarerooz = "07 "
+                    hijriDay = "07 "
                 Case 26, 56, 86, 117, 148, 179, 210, 241, 272, 302, 332, 362
-                    shomarerooz = "08 "
+                    hijriDay = "08 "
                 Case 27, 57, 87, 118, 149, 180, 211, 242, 273, 303, 333, 363
-                    shomarerooz = "09 "
+                    hijriDay = "09 "
                 Case 28, 58, 88, 119, 150, 181, 212, 243, 274, 304, 334, 364
-                    shomarerooz = "10"
+                    hijriDay = "10"
                 Case 29, 59, 89, 120, 151, 182, 213, 244, 275, 305, 335, 365
-                    shomarerooz = "11"
+                    hijriDay = "11"
                 Case 0, 30, 60, 90, 121, 152, 183, 214, 245, 276, 306, 336
-                    shomarerooz = "12"
+                    hijriDay = "12"
                 Case 1, 31, 61, 91, 122, 153, 184, 215, 246, 277, 307, 337
-                    shomarerooz = "13"
+                    hijriDay = "13"
                 Case 2, 32, 62, 92, 123, 154, 185, 216, 247, 278, 308, 338
-                    shomarerooz = "14"
+                    hijriDay = "14"
                 Case 3, 33, 63, 93, 124, 155, 186, 217, 248, 279, 309, 339
-                    shomarerooz = "15 "
+                    hijriDay = "15 "
                 Case 4, 34, 64, 94, 125, 156, 187, 218, 249, 280, 310, 340
-                    shomarerooz = "16"
+                    hijriDay = "16"
                 Case 5, 35, 65, 95, 126, 157, 188, 219, 250, 281, 311, 341
-                    shomarerooz = "17 "
+                    hijriDay = "17 "
                 Case 6, 36, 66, 96, 127, 158, 189, 220, 251, 282, 312, 342
-                    shomarerooz = "18 "
+                    hijriDay = "18 "
                 Case 7, 37, 67, 97, 128, 159, 190, 221, 252, 283, 313, 343
-                    shomarerooz = "19 "
+                    hijriDay = "19 "
                 Case 8, 38, 68, 98, 129, 160, 191, 222, 253, 284, 314, 344
-                    shomarerooz = "20 "
+                    hijriDay = "20 "
                 Case 9, 39, 69, 99, 130, 161, 192, 223, 254, 285, 315, 345
-                    shomarerooz = "21 "
+                    hijriDay = "21 "
                 Case 10, 40, 70, 100, 131, 162, 193, 224, 255, 286, 316, 346
-                    shomarerooz = "22 "
+                    hijriDay = "22 "
                 Case 11, 41, 71, 101, 132, 163, 194, 225, 256, 287, 317, 347
-                    shomarerooz = "23 "
+                    hijriDay = "23 "
                 Case 12, 42, 72, 102, 133, 164, 195, 226, 257, 288, 318, 348
-                    shomarerooz = "24 "
+                    hijriDay = "24 "
                 Case 13, 43, 73, 103, 134, 165, 196, 227, 258, 289, 319, 349
-                    shomarerooz = "25 "
+                    hijriDay = "25 "
                 Case 14, 44, 74, 104, 135, 166, 197, 228, 259, 290, 320, 350
-                    shomarerooz = "26 "
+                    hijriDay = "26 "
                 Case 15, 45, 75, 105, 136, 167, 198, 229, 260, 291, 321, 351
-                    shomarerooz = "27 "
+                    hijriDay = "27 "
                 Case 16, 46, 76, 106, 137, 168, 199, 230, 261, 292, 322, 352
-                    shomarerooz = "28 "
+                    hijriDay = "28 "
                 Case 17, 47, 77, 107, 138, 169, 200, 231, 262, 293, 323, 353
-                    shomarerooz = "29"
+                    hijriDay = "29"
                 Case 18, 48, 78, 108, 139, 170, 201, 232, 263, 294, 324, 354
-                    shomarerooz = "30"
+                    hijriDay = "30"
                 Case 109, 140, 171, 202, 233, 264
-                    shomarerooz = "31"
+                    hijriDay = "31"
             End Select
             'ماه زرتشتی
             Select Case Today.DayOfYear - 4
@@ -168,175 +167,175 @@ Partial Public Class Form1
                 Case 0, 30, 60, 96, 126, 156, 186, 216, 246, 276, 306, 336
                     nabor = "نـَبــُر"
                 Case 94
-                    malef = "فروردینگان"
+                    feast = "فروردینگان"
                 Case 108
-                    malef = "اَردیبهشتگان"
+                    feast = "اَردیبهشتگان"
                 Case 141
-                    malef = "خوردادگان"
+                    feast = "خوردادگان"
                 Case 178
-                    malef = "تیرگان"
+                    feast = "تیرگان"
                 Case 202
-                    malef = "اَمردادگان"
+                    feast = "اَمردادگان"
                 Case 229
-                    malef = "شهریورگان"
+                    feast = "شهریورگان"
                 Case 271
-                    malef = "مهرگان"
+                    feast = "مهرگان"
                 Case 295
-                    malef = "آبانگان"
+                    feast = "آبانگان"
                 Case 324
-                    malef = "آذرگان"
+                    feast = "آذرگان"
                 ' Deygan is listed on four days, DayOfYear 6, 350, 357 and 364. These are the Dey
                 ' month days named Dey be Din, Ourmazd, Dey be Azar and Dey be Mehr.
                 Case 2, 346, 353, 360
-                    malef = "دیگان"
+                    feast = "دیگان"
                 Case 11
-                    malef = "بهمنگان - نـَبـُر"
+                    feast = "بهمنگان - نـَبـُر"
                 Case 44
-                    malef = "اسپندگان"
+                    feast = "اسپندگان"
                 ' Nowruz covers DayOfYear 80 to 84, and 81 also carries Nabor.
                 Case 76, 78, 79, 80
-                    malef = "نوروز"
+                    feast = "نوروز"
                 Case 77
-                    malef = "نوروز - نـَبـُر"
+                    feast = "نوروز - نـَبـُر"
             End Select
         Else
             ' Else branch, which covers every year whose Year Mod 4 is not 1.
             Select Case Today.DayOfYear
                 Case 80 To 110
-                    chahar = "01"
+                    hijriMonth = "01"
                 Case 111 To 141
-                    chahar = "02"
+                    hijriMonth = "02"
                 Case 142 To 172
-                    chahar = "03"
+                    hijriMonth = "03"
                 Case 173 To 203
-                    chahar = "04"
+                    hijriMonth = "04"
                 Case 204 To 234
-                    chahar = "05"
+                    hijriMonth = "05"
                 Case 235 To 265
-                    chahar = "06"
+                    hijriMonth = "06"
                 Case 266 To 295
-                    chahar = "07"
+                    hijriMonth = "07"
                 Case 296 To 325
-                    chahar = "08"
+                    hijriMonth = "08"
                 Case 326 To 355
-                    chahar = "09"
+                    hijriMonth = "09"
                 Case 356 To 366
-                    chahar = "10"
+                    hijriMonth = "10"
                 Case 1 To 20
-                    chahar = "10"
+                    hijriMonth = "10"
                 Case 21 To 50
-                    chahar = "11"
+                    hijriMonth = "11"
                 Case 51 To 79
-                    chahar = "12"
+                    hijriMonth = "12"
 
             End Select
 
             Select Case Today.DayOfYear - 1
                 Case 20, 50, 79, 110, 141, 172, 203, 234, 265, 295, 325, 355
-                    shomarerooz = "01 "
+                    hijriDay = "01 "
                 Case 21, 51, 80, 111, 142, 173, 204, 235, 266, 296, 326, 356
-                    shomarerooz = "02 "
+                    hijriDay = "02 "
                 Case 22, 52, 81, 112, 143, 174, 205, 236, 267, 297, 327, 357
-                    shomarerooz = "03 "
+                    hijriDay = "03 "
                 Case 23, 53, 82, 113, 144, 175, 206, 237, 268, 298, 328, 358
-                    shomarerooz = "04 "
+                    hijriDay = "04 "
                 Case 24, 54, 83, 114, 145, 176, 207, 238, 269, 299, 329, 359
-                    shomarerooz = "05 "
+                    hijriDay = "05 "
                 Case 25, 55, 84, 115, 146, 177, 208, 239, 270, 300, 330, 360
-                    shomarerooz = "06 "
+                    hijriDay = "06 "
                 Case 26, 56, 85, 116, 147, 178, 209, 240, 271, 301, 331, 361
-                    shomarerooz = "07 "
+                    hijriDay = "07 "
                 Case 27, 57, 86, 117, 148, 179, 210, 241, 272, 302, 332, 362
-                    shomarerooz = "08 "
+                    hijriDay = "08 "
                 Case 28, 58, 87, 118, 149, 180, 211, 242, 273, 303, 333, 363
-                    shomarerooz = "09 "
+                    hijriDay = "09 "
                 Case 29, 59, 88, 119, 150, 181, 212, 243, 274, 304, 334, 364
-                    shomarerooz = "10"
+                    hijriDay = "10"
                 Case 0, 30, 60, 89, 120, 151, 182, 213, 244, 275, 305, 335, 365
-                    shomarerooz = "11"
+                    hijriDay = "11"
                 Case 1, 31, 61, 90, 121, 152, 183, 214, 245, 276, 306, 336
-                    shomarerooz = "12"
+                    hijriDay = "12"
                 Case 2, 32, 62, 91, 122, 153, 184, 215, 246, 277, 307, 337
-                    shomarerooz = "13"
+                    hijriDay = "13"
                 Case 3, 33, 63, 92, 123, 154, 185, 216, 247, 278, 308, 338
-                    shomarerooz = "14"
+                    hijriDay = "14"
                 Case 4, 34, 64, 93, 124, 155, 186, 217, 248, 279, 309, 339
-                    shomarerooz = "15 "
+                    hijriDay = "15 "
                 Case 5, 35, 65, 94, 125, 156, 187, 218, 249, 280, 310, 340
-                    shomarerooz = "16"
+                    hijriDay = "16"
                 Case 6, 36, 66, 95, 126, 157, 188, 219, 250, 281, 311, 341
-                    shomarerooz = "17 "
+                    hijriDay = "17 "
                 Case 7, 37, 67, 96, 127, 158, 189, 220, 251, 282, 312, 342
-                    shomarerooz = "18 "
+                    hijriDay = "18 "
                 Case 8, 38, 68, 97, 128, 159, 190, 221, 252, 283, 313, 343
-                    shomarerooz = "19 "
+                    hijriDay = "19 "
                 Case 9, 39, 69, 98, 129, 160, 191, 222, 253, 284, 314, 344
-                    shomarerooz = "20 "
+                    hijriDay = "20 "
                 Case 10, 40, 70, 99, 130, 161, 192, 223, 254, 285, 315, 345
-                    shomarerooz = "21 "
+                    hijriDay = "21 "
                 Case 11, 41, 71, 100, 131, 162, 193, 224, 255, 286, 316, 346
-                    shomarerooz = "22 "
+                    hijriDay = "22 "
                 Case 12, 42, 72, 101, 132, 163, 194, 225, 256, 287, 317, 347
-                    shomarerooz = "23 "
+                    hijriDay = "23 "
                 Case 13, 43, 73, 102, 133, 164, 195, 226, 257, 288, 318, 348
-                    shomarerooz = "24 "
+                    hijriDay = "24 "
                 Case 14, 44, 74, 103, 134, 165, 196, 227, 258, 289, 319, 349
-                    shomarerooz = "25 "
+                    hijriDay = "25 "
                 Case 15, 45, 75, 104, 135, 166, 197, 228, 259, 290, 320, 350
-                    shomarerooz = "26 "
+                    hijriDay = "26 "
                 Case 16, 46, 76, 105, 136, 167, 198, 229, 260, 291, 321, 351
-                    shomarerooz = "27 "
+                    hijriDay = "27 "
                 Case 17, 47, 77, 106, 137, 168, 199, 230, 261, 292, 322, 352
-                    shomarerooz = "28 "
+                    hijriDay = "28 "
                 Case 18, 48, 78, 107, 138, 169, 200, 231, 262, 293, 323, 353
-                    shomarerooz = "29"
+                    hijriDay = "29"
                 Case 19, 49, 108, 139, 170, 201, 232, 263, 294, 324, 354
-                    shomarerooz = "30"
+                    hijriDay = "30"
                 Case 109, 140, 171, 202, 233, 264
-                    shomarerooz = "31"
+                    hijriDay = "31"
             End Select
             'ماه زرتشتی
             Select Case Today.DayOfYear - 5
                 Case 0, 21, 23, 30, 41, 51, 53, 60, 71, 86, 88, 95, 106, 116, 118, 125, 136, 146, 148, 155, 166, 176, 178, 185, 196, 206, 208, 215, 226, 236, 238, 245, 256, 266, 268, 275, 286, 296, 298, 305, 316, 326, 328, 335, 346, 356, 358
                     nabor = "نـَبــُر"
                 Case 93
-                    malef = "فروردینگان"
+                    feast = "فروردینگان"
                 Case 107
-                    malef = "اَردیبهشتگان"
+                    feast = "اَردیبهشتگان"
                 Case 140
-                    malef = "خوردادگان"
+                    feast = "خوردادگان"
                 Case 177
-                    malef = "تیرگان"
+                    feast = "تیرگان"
                 Case 201
-                    malef = "اَمردادگان"
+                    feast = "اَمردادگان"
                 Case 228
-                    malef = "شهریورگان"
+                    feast = "شهریورگان"
                 Case 270
-                    malef = "مهرگان"
+                    feast = "مهرگان"
                 Case 294
-                    malef = "آبانگان"
+                    feast = "آبانگان"
                 Case 323
-                    malef = "آذرگان"
+                    feast = "آذرگان"
                 Case 2, 345, 352, 359
-                    malef = "دیگان"
+                    feast = "دیگان"
                 Case 11
-                    malef = "بهمنگان - نـَبـُر"
+                    feast = "بهمنگان - نـَبـُر"
                 Case 44
-                    malef = "اسپندگان"
+                    feast = "اسپندگان"
                 Case 75, 77, 78, 79
-                    malef = "نوروز "
+                    feast = "نوروز "
                 Case 76
-                    malef = "نوروز - نـَبـُر"
+                    feast = "نوروز - نـَبـُر"
                 ' The listed values leave both strings empty, as they already are from the start
                 ' of the method.
                 Case 1, 3, 5, 6, 7, 9, 8, 10, 12, 14, 15, 16, 17, 18, 19, 20, 22, 24, 26, 27, 28, 29, 31, 33, 34, 35, 36, 37, 38, 39, 40, 42, 43, 45, 47, 48, 49, 50, 52, 54, 56, 57, 58, 59, 61, 63, 64, 65, 66, 67, 68, 69, 70, 72, 74, 80, 82, 83, 84, 85, 87, 89, 91, 92, 94, 96, 98, 99, 100, 101, 102, 103, 104, 105, 108, 110, 111, 112, 113, 114, 115, 117, 119, 121, 122, 123, 124, 126, 128, 129, 130, 131, 132, 133, 134, 135, 137, 139, 141, 143, 144, 145, 147, 149, 151, 152, 153, 154, 156, 158, 159, 160, 161, 162, 163, 164, 165, 167, 169, 170, 171, 172, 173, 174, 175, 179, 181, 182, 183, 184, 186, 188, 189, 190, 191, 192, 193, 194, 195, 197, 199, 200, 202, 204, 205, 207, 209, 211, 212, 213, 214, 216, 218, 219, 220, 221, 222, 223, 224, 225, 227, 229, 231, 232, 233, 234, 235, 237, 239, 241, 242, 243, 244, 246, 248, 249, 250, 251, 252, 253, 254, 255, 257, 259, 260, 261, 262, 263, 264, 265, 267, 269, 271, 273, 274, 276, 278, 279, 280, 281, 282, 283, 284, 285, 287, 289, 290, 291, 292, 293, 295, 297, 299, 301, 302, 303, 304, 306, 308, 309, 310, 311, 312, 313, 314, 315, 317, 319, 320, 321, 322, 324, 325, 327, 329, 331, 332, 333, 334, 336, 338, 339, 340, 341, 342, 343, 344, 347, 349, 350, 351, 353, 355, 357
-                    malef = ""
+                    feast = ""
                     nabor = ""
             End Select
         End If
-        ' The Select Case sets at most one of nabor and malef. The combined strings already carry
+        ' The Select Case sets at most one of nabor and feast. The combined strings already carry
         ' both words.
-        Label6.Text = nabor & malef
+        Label6.Text = nabor & feast
 
         ' Zoroastrian year: the Gregorian year plus 1737 before day 80, and plus 1738 from day 80
         ' on. For 2025 that is 3762 on day 79 and 3763 on day 80. Label5 and Label9 read this
@@ -571,114 +570,114 @@ Partial Public Class Form1
                     Label4.Text = "وهیشتوایش"
             End Select
         End If
-        Dim namemaheena1 As String
-        namemaheena1 = ""
+        Dim eventName As String
+        eventName = ""
         If Today.Year Mod 4 = 1 Then
             ' Event, gahambar and pilgrimage days. From day 85 on both year branches use the same
             ' numbers. Before that the Else branch is one day later, for example Sadeh at 30
             ' against 29.
             Select Case Today.DayOfYear
                 Case 1, 2, 3, 365, 366
-                    namemaheena1 = "گاهان بار میدیاریم گاه"
+                    eventName = "گاهان بار میدیاریم گاه"
                 Case 29
-                    namemaheena1 = "جشن سده- تعطیل زرتشتیان"
+                    eventName = "جشن سده- تعطیل زرتشتیان"
                 Case 44
-                    namemaheena1 = "پُرسه اسفند ماه"
+                    eventName = "پُرسه اسفند ماه"
                 Case 74 To 78
-                    namemaheena1 = "گاهان بار همس پت میدیم گاه"
+                    eventName = "گاهان بار همس پت میدیم گاه"
                 Case 79
                     ' On day 79 this writes Label6 directly, replacing the text built from nabor
-                    ' and malef above. namemaheena1 stays empty that day.
+                    ' and feast above. eventName stays empty that day.
                     Label6.Text = "تش بوم (آتش افروزی بر روی بام)"
                 Case 85
-                    namemaheena1 = "زادروز اشو زرتشت"
+                    eventName = "زادروز اشو زرتشت"
                 Case 86 To 90
-                    namemaheena1 = "روزهای زیارت پیر هِریشت"
+                    eventName = "روزهای زیارت پیر هِریشت"
                 Case 120 To 124
-                    namemaheena1 = "گاهان بار مدیوزرم گاه"
+                    eventName = "گاهان بار مدیوزرم گاه"
                 Case 165
-                    namemaheena1 = "زیارت ستی پیر - زیارت پیر سبز"
+                    eventName = "زیارت ستی پیر - زیارت پیر سبز"
                 Case 166 To 169
-                    namemaheena1 = "زیارت پیر سبز"
+                    eventName = "زیارت پیر سبز"
                 Case 170
-                    namemaheena1 = "پرسه تیر ماه"
+                    eventName = "پرسه تیر ماه"
                 Case 174 To 178
-                    namemaheena1 = "زیارت پیر نارستانه"
+                    eventName = "زیارت پیر نارستانه"
                 Case 180 To 184
-                    namemaheena1 = "گاهان بار میدیوشهم گاه"
+                    eventName = "گاهان بار میدیوشهم گاه"
                 Case 185 To 189
-                    namemaheena1 = "زیارت پیر پارس بانو"
+                    eventName = "زیارت پیر پارس بانو"
                 Case 215 To 219
-                    namemaheena1 = "زیارت پیر نارکی"
+                    eventName = "زیارت پیر نارکی"
                 Case 255 To 259
-                    namemaheena1 = "گاهان بار پیته شهیم گاه"
+                    eventName = "گاهان بار پیته شهیم گاه"
                 Case 285 To 289
-                    namemaheena1 = "گاهان بار ایاسرم گاه"
+                    eventName = "گاهان بار ایاسرم گاه"
                 Case 349
-                    namemaheena1 = "شب یلدای زرتشتیان"
+                    eventName = "شب یلدای زرتشتیان"
                 Case 360
-                    namemaheena1 = "درگذشت اشو زرتشت - پرسه"
+                    eventName = "درگذشت اشو زرتشت - پرسه"
                 Case 98
-                    namemaheena1 = "پرسه همگانی - فرودوگ"
+                    eventName = "پرسه همگانی - فرودوگ"
                 ' The listed days show no event. A day that matches no case also keeps the empty
                 ' value set above.
                 Case 4, 6, 7, 8, 9, 10, 11, 12, 13, 14, 15, 16, 17, 18, 19, 20, 21, 22, 23, 24, 25, 26, 27, 28, 30, 32, 33, 34, 35, 36, 37, 38, 39, 40, 41, 42, 43, 45, 47, 48, 49, 50, 51, 52, 53, 54, 55, 56, 57, 58, 59, 60, 61, 62, 63, 64, 65, 66, 67, 68, 69, 70, 71, 72, 73, 80, 82, 83, 84, 91, 93, 94, 95, 96, 97, 99, 101, 102, 103, 104, 105, 106, 107, 108, 109, 110, 111, 112, 113, 114, 115, 116, 117, 118, 119, 125, 127, 128, 129, 130, 131, 132, 133, 134, 135, 136, 137, 138, 139, 140, 141, 142, 143, 144, 145, 146, 147, 148, 149, 150, 151, 152, 153, 154, 155, 156, 157, 158, 159, 160, 161, 162, 163, 164, 171, 173, 179, 190, 192, 193, 194, 195, 196, 197, 198, 199, 200, 201, 202, 203, 204, 205, 206, 207, 208, 209, 210, 211, 212, 213, 214, 220, 222, 223, 224, 225, 226, 227, 228, 229, 230, 231, 232, 233, 234, 235, 236, 237, 238, 239, 240, 241, 242, 243, 244, 245, 246, 247, 248, 249, 250, 251, 252, 253, 254, 260, 262, 263, 264, 265, 266, 267, 268, 269, 270, 271, 272, 273, 274, 275, 276, 277, 278, 279, 280, 281, 282, 283, 284, 290, 292, 293, 294, 295, 296, 297, 298, 299, 300, 301, 302, 303, 304, 305, 306, 307, 308, 309, 310, 311, 312, 313, 314, 315, 316, 317, 318, 319, 320, 321, 322, 323, 324, 325, 326, 327, 328, 329, 330, 331, 332, 333, 334, 335, 336, 337, 338, 339, 340, 341, 342, 343, 344, 345, 346, 347, 348, 350, 352, 353, 354, 355, 356, 357, 358, 359, 361, 363, 364
-                    namemaheena1 = ""
+                    eventName = ""
             End Select
         Else
 
             Select Case Today.DayOfYear
                 Case 1, 2, 3, 4, 365, 366
-                    namemaheena1 = "گاهان بار میدیاریم گاه"
+                    eventName = "گاهان بار میدیاریم گاه"
                 Case 30
-                    namemaheena1 = "جشن سده- تعطیل زرتشتیان"
+                    eventName = "جشن سده- تعطیل زرتشتیان"
                 Case 45
-                    namemaheena1 = "پُرسه اسفند ماه"
+                    eventName = "پُرسه اسفند ماه"
                 Case 75 To 79
-                    namemaheena1 = "گاهان بار همس پت میدیم گاه"
+                    eventName = "گاهان بار همس پت میدیم گاه"
                 Case 85
-                    namemaheena1 = "زادروز اشو زرتشت"
+                    eventName = "زادروز اشو زرتشت"
                 Case 86 To 90
-                    namemaheena1 = "روزهای زیارت پیر هِریشت"
+                    eventName = "روزهای زیارت پیر هِریشت"
                 Case 120 To 124
-                    namemaheena1 = "گاهان بار مدیوزرم گاه"
+                    eventName = "گاهان بار مدیوزرم گاه"
                 Case 165
-                    namemaheena1 = "زیارت ستی پیر - زیارت پیر سبز"
+                    eventName = "زیارت ستی پیر - زیارت پیر سبز"
                 Case 166 To 169
-                    namemaheena1 = "زیارت پیر سبز"
+                    eventName = "زیارت پیر سبز"
                 Case 170
-                    namemaheena1 = "پرسه تیر ماه"
+                    eventName = "پرسه تیر ماه"
                 Case 174 To 178
-                    namemaheena1 = "زیارت پیر نارستانه"
+                    eventName = "زیارت پیر نارستانه"
                 Case 180 To 184
-                    namemaheena1 = "گاهان بار میدیوشهم گاه"
+                    eventName = "گاهان بار میدیوشهم گاه"
                 Case 185 To 189
-                    namemaheena1 = "زیارت پیر پارس بانو"
+                    eventName = "زیارت پیر پارس بانو"
                 Case 215 To 219
-                    namemaheena1 = "زیارت پیر نارکی"
+                    eventName = "زیارت پیر نارکی"
                 Case 255 To 259
-                    namemaheena1 = "گاهان بار پیته شهیم گاه"
+                    eventName = "گاهان بار پیته شهیم گاه"
                 Case 285 To 289
-                    namemaheena1 = "گاهان بار ایاسرم گاه"
+                    eventName = "گاهان بار ایاسرم گاه"
                 Case 349
-                    namemaheena1 = "شب یلدای زرتشتیان"
+                    eventName = "شب یلدای زرتشتیان"
                 Case 360
-                    namemaheena1 = "درگذشت اشو زرتشت - پرسه"
+                    eventName = "درگذشت اشو زرتشت - پرسه"
                 Case 98
-                    namemaheena1 = "پرسه همگانی - فرودوگ"
+                    eventName = "پرسه همگانی - فرودوگ"
                 Case 5, 7, 8, 9, 10, 11, 12, 13, 14, 15, 16, 17, 18, 19, 20, 21, 22, 23, 24, 25, 26, 27, 28, 29, 31, 33, 34, 35, 36, 37, 38, 39, 40, 41, 42, 43, 44, 46, 48, 49, 50, 51, 52, 53, 54, 55, 56, 57, 58, 59, 60, 61, 62, 63, 64, 65, 66, 67, 68, 69, 70, 71, 72, 73, 74, 81, 83, 84, 85, 92, 94, 95, 96, 97, 98, 100, 102, 103, 104, 105, 106, 107, 108, 109, 110, 111, 112, 113, 114, 115, 116, 117, 118, 119, 120, 121, 125, 127, 128, 129, 130, 131, 132, 133, 134, 135, 136, 137, 138, 139, 140, 141, 141, 142, 143, 144, 145, 146, 147, 148, 149, 150, 151, 152, 153, 154, 155, 156, 157, 158, 159, 160, 161, 162, 163, 164, 171, 174, 179, 190, 192, 193, 194, 195, 196, 197, 198, 199, 200, 201, 202, 203, 204, 205, 206, 207, 208, 209, 210, 211, 212, 213, 214, 220, 222, 223, 224, 225, 226, 227, 228, 229, 230, 231, 232, 233, 234, 235, 236, 237, 239, 239, 240, 241, 242, 243, 244, 245, 246, 247, 248, 249, 250, 251, 252, 253, 254, 260, 262, 263, 264, 265, 266, 267, 268, 269, 270, 271, 272, 273, 274, 275, 276, 277, 278, 279, 280, 281, 282, 283, 284, 290, 292, 293, 294, 295, 296, 297, 298, 299, 300, 301, 302, 303, 304, 305, 306, 307, 308, 309, 310, 311, 312, 313, 314, 315, 316, 317, 318, 319, 320, 321, 322, 323, 324, 325, 326, 327, 328, 329, 330, 331, 332, 333, 334, 335, 336, 337, 338, 339, 340, 341, 342, 343, 344, 345, 346, 347, 351, 353, 354, 355, 356, 357, 358, 359, 361, 362, 363
-                    namemaheena1 = ""
+                    eventName = ""
             End Select
 
         End If
         ' An empty Label11 is hidden, and the panel is shortened below.
-        Label11.Text = namemaheena1
+        Label11.Text = eventName
         '''''''''''''''''''''''''چاپ تاریخ میلادی
         Label8.Text = Str(Today.Day) & " / " & Str(Today.Month) & " / " & Str(Today.Year)
         ' The Persian solar year is the Zoroastrian year minus 2359, for example 3763 - 2359 =
         ' 1404. The number is read back from Label2.Text with Val, so Label2 must already hold it.
         ' Str keeps a leading space for the sign.
-        Label9.Text = shomarerooz & " / " & chahar & " / " & Str(Val(Label2.Text) - 2359)
+        Label9.Text = hijriDay & " / " & hijriMonth & " / " & Str(Val(Label2.Text) - 2359)
         ''''''''''''''''''''''''''''''''''تنظیمات
         If Form5.CheckBox1.Checked = True And Form5.CheckBox4.Checked = True And Form5.CheckBox3.Checked = True And Form5.CheckBox2.Checked = True Then
 
@@ -688,7 +687,7 @@ Partial Public Class Form1
             Label8.Visible = True
             Label9.Visible = True
             Label11.Visible = True
-            aa = 240
+            fullHeight = 240
 
             Label5.SetBounds(0, 60, 210, 30)
             Label1.SetBounds(0, 85, 210, 30)
@@ -704,7 +703,7 @@ Partial Public Class Form1
             Label8.Visible = True
             Label9.Visible = True
             Label11.Visible = True
-            aa = 205
+            fullHeight = 205
 
             Label5.SetBounds(500, 600, 0, 0)
             Label1.SetBounds(0, 60, 210, 30)
@@ -721,7 +720,7 @@ Partial Public Class Form1
             Label8.Visible = True
             Label9.Visible = True
             Label11.Visible = True
-            aa = 205
+            fullHeight = 205
 
             Label5.SetBounds(0, 60, 210, 30)
             Label1.SetBounds(500, 865, 0, 0)
@@ -739,7 +738,7 @@ Partial Public Class Form1
             Label8.Visible = False
             Label9.Visible = True
             Label11.Visible = True
-            aa = 205
+            fullHeight = 205
 
             Label5.SetBounds(0, 60, 210, 30)
             Label1.SetBounds(0, 85, 210, 30)
@@ -757,7 +756,7 @@ Partial Public Class Form1
             Label8.Visible = True
             Label9.Visible = False
             Label11.Visible = True
-            aa = 205
+            fullHeight = 205
 
             Label5.SetBounds(0, 60, 210, 30)
             Label1.SetBounds(0, 85, 210, 30)
@@ -776,7 +775,7 @@ Partial Public Class Form1
             Label8.Visible = True
             Label9.Visible = True
             Label11.Visible = True
-            aa = 175
+            fullHeight = 175
 
             Label5.SetBounds(500, 600, 0, 0)
             Label1.SetBounds(550, 600, 0, 0)
@@ -793,7 +792,7 @@ Partial Public Class Form1
             Label8.Visible = False
             Label9.Visible = True
             Label11.Visible = True
-            aa = 175
+            fullHeight = 175
 
             Label5.SetBounds(500, 600, 0, 0)
             Label1.SetBounds(0, 60, 210, 30)
@@ -810,7 +809,7 @@ Partial Public Class Form1
             Label8.Visible = True
             Label9.Visible = False
             Label11.Visible = True
-            aa = 175
+            fullHeight = 175
 
             Label5.SetBounds(500, 600, 0, 0)
             Label1.SetBounds(0, 60, 210, 30)
@@ -828,7 +827,7 @@ Partial Public Class Form1
             Label9.Visible = True
             Label6.Visible = True
             Label11.Visible = True
-            aa = 175
+            fullHeight = 175
 
             Label5.SetBounds(0, 60, 210, 30)
             Label1.SetBounds(0, 850, 0, 0)
@@ -845,7 +844,7 @@ Partial Public Class Form1
             Label9.Visible = False
             Label6.Visible = True
             Label11.Visible = True
-            aa = 175
+            fullHeight = 175
 
             Label5.SetBounds(0, 60, 210, 30)
             Label1.SetBounds(0, 850, 0, 0)
@@ -862,7 +861,7 @@ Partial Public Class Form1
             Label9.Visible = False
             Label6.Visible = True
             Label11.Visible = True
-            aa = 175
+            fullHeight = 175
 
             Label5.SetBounds(0, 60, 210, 30)
             Label1.SetBounds(0, 85, 210, 30)
@@ -879,7 +878,7 @@ Partial Public Class Form1
             Label9.Visible = True
             Label6.Visible = True
             Label11.Visible = True
-            aa = 145
+            fullHeight = 145
 
             Label5.SetBounds(0, 600, 0, 0)
             Label1.SetBounds(0, 850, 0, 0)
@@ -896,7 +895,7 @@ Partial Public Class Form1
             Label9.Visible = False
             Label6.Visible = True
             Label11.Visible = True
-            aa = 145
+            fullHeight = 145
 
             Label5.SetBounds(0, 600, 210, 30)
             Label1.SetBounds(0, 850, 210, 30)
@@ -913,7 +912,7 @@ Partial Public Class Form1
             Label9.Visible = False
             Label6.Visible = True
             Label11.Visible = True
-            aa = 145
+            fullHeight = 145
 
             Label5.SetBounds(0, 600, 210, 30)
             Label1.SetBounds(0, 60, 210, 30)
@@ -930,7 +929,7 @@ Partial Public Class Form1
             Label9.Visible = False
             Label6.Visible = True
             Label11.Visible = True
-            aa = 145
+            fullHeight = 145
 
             Label5.SetBounds(0, 60, 210, 30)
             Label1.SetBounds(0, 600, 0, 0)
@@ -947,7 +946,7 @@ Partial Public Class Form1
             Label9.Visible = False
             Label6.Visible = True
             Label11.Visible = True
-            aa = 125
+            fullHeight = 125
 
             Label5.SetBounds(0, 600, 0, 0)
             Label1.SetBounds(0, 600, 0, 0)
@@ -964,13 +963,13 @@ Partial Public Class Form1
             ' Label11 moves up into Label6's slot only when Label6 is empty. The layout block puts
             ' it back lower on the next tick.
             Label11.Location = Label6.Location
-            Me.Height = aa - 30
+            Me.Height = fullHeight - 30
         ElseIf Label6.Text = "" And Label11.Text = "" Then
-            Me.Height = aa - 55
+            Me.Height = fullHeight - 55
         ElseIf Label6.Text <> "" And Label11.Text = "" Then
-            Me.Height = aa - 30
+            Me.Height = fullHeight - 30
         Else
-            Me.Height = aa
+            Me.Height = fullHeight
         End If
 
         '''''''''''''مخفی کردن''''''''''''''''''
@@ -1006,290 +1005,290 @@ Partial Public Class Form1
             Label8.Width = 210
         End If
         '''''''''''''''''''' گاه شماره زرتشتی'''''''''''''''
-        namerooz = ""
-        namemaheena = 1
-        namehariena = 1
+        zoroastrianMonthEnglish = ""
+        zoroastrianMonth = "1"
+        zoroastrianDay = "1"
 
         If Today.Year Mod 4 = 1 Then
             Select Case Today.DayOfYear
                 Case 80 To 109
-                    namemaheena = "01"
-                    namerooz = "01"
+                    zoroastrianMonth = "01"
+                    zoroastrianMonthEnglish = "01"
                 Case 110 To 139
-                    namemaheena = "02 "
-                    namerooz = "02"
+                    zoroastrianMonth = "02 "
+                    zoroastrianMonthEnglish = "02"
                 Case 140 To 169
-                    namemaheena = "03"
-                    namerooz = "03"
+                    zoroastrianMonth = "03"
+                    zoroastrianMonthEnglish = "03"
                 Case 170 To 199
-                    namemaheena = "04"
-                    namerooz = "04"
+                    zoroastrianMonth = "04"
+                    zoroastrianMonthEnglish = "04"
                 Case 200 To 229
-                    namemaheena = "05"
-                    namerooz = "05"
+                    zoroastrianMonth = "05"
+                    zoroastrianMonthEnglish = "05"
                 Case 230 To 259
-                    namemaheena = "06"
-                    namerooz = "06"
+                    zoroastrianMonth = "06"
+                    zoroastrianMonthEnglish = "06"
                 Case 260 To 289
-                    namemaheena = "07"
-                    namerooz = "07"
+                    zoroastrianMonth = "07"
+                    zoroastrianMonthEnglish = "07"
                 Case 290 To 319
-                    namemaheena = "08"
-                    namerooz = "08"
+                    zoroastrianMonth = "08"
+                    zoroastrianMonthEnglish = "08"
                 Case 320 To 349
-                    namemaheena = "09"
-                    namerooz = "09"
+                    zoroastrianMonth = "09"
+                    zoroastrianMonthEnglish = "09"
                 Case 350 To 366
-                    namemaheena = "10"
-                    namerooz = "10"
+                    zoroastrianMonth = "10"
+                    zoroastrianMonthEnglish = "10"
                 Case 1 To 13
-                    namemaheena = "10"
-                    namerooz = "10"
+                    zoroastrianMonth = "10"
+                    zoroastrianMonthEnglish = "10"
                 Case 14 To 43
-                    namemaheena = "11"
-                    namerooz = "11"
+                    zoroastrianMonth = "11"
+                    zoroastrianMonthEnglish = "11"
                 Case 44 To 73
-                    namemaheena = "12"
-                    namerooz = "12"
+                    zoroastrianMonth = "12"
+                    zoroastrianMonthEnglish = "12"
                 Case 74 To 79
-                    ' In Panje, namemaheena holds the Persian word and namerooz the Latin "Panje".
-                    ' In every other month both hold the same two-digit number. English shows
-                    ' namerooz and Persian shows namemaheena.
-                    namemaheena = "پنجه"
-                    namerooz = "Panje"
+                    ' In Panje, zoroastrianMonth holds the Persian word and zoroastrianMonthEnglish
+                    ' the Latin "Panje". In every other month both hold the same two-digit number.
+                    ' English shows zoroastrianMonthEnglish and Persian shows zoroastrianMonth.
+                    zoroastrianMonth = "پنجه"
+                    zoroastrianMonthEnglish = "Panje"
             End Select
             ' Same zero-based layout as the Label4 table. Panje days are numbered 01 to 06 here
             ' and 01 to 05 in the other branch.
             Select Case Today.DayOfYear - 1
                 Case 13, 43, 79, 109, 139, 169, 199, 229, 259, 289, 319, 349
-                    namehariena = "01 "
+                    zoroastrianDay = "01 "
                 Case 14, 44, 80, 110, 140, 170, 200, 230, 260, 290, 320, 350
-                    namehariena = "02 "
+                    zoroastrianDay = "02 "
                 Case 15, 45, 81, 111, 141, 171, 201, 231, 261, 291, 321, 351
-                    namehariena = "03 "
+                    zoroastrianDay = "03 "
                 Case 16, 46, 82, 112, 142, 172, 202, 232, 262, 292, 322, 352
-                    namehariena = "04 "
+                    zoroastrianDay = "04 "
                 Case 17, 47, 83, 113, 143, 173, 203, 233, 263, 293, 323, 353
-                    namehariena = "05 "
+                    zoroastrianDay = "05 "
                 Case 18, 48, 84, 114, 144, 174, 204, 234, 264, 294, 324, 354
-                    namehariena = "06 "
+                    zoroastrianDay = "06 "
                 Case 19, 49, 85, 115, 145, 175, 205, 235, 265, 295, 325, 355
-                    namehariena = "07 "
+                    zoroastrianDay = "07 "
                 Case 20, 50, 86, 116, 146, 176, 206, 236, 266, 296, 326, 356
-                    namehariena = "08 "
+                    zoroastrianDay = "08 "
                 Case 21, 51, 87, 117, 147, 177, 207, 237, 267, 297, 327, 357
-                    namehariena = "09 "
+                    zoroastrianDay = "09 "
                 Case 22, 52, 88, 118, 148, 178, 208, 238, 268, 298, 328, 358
-                    namehariena = "10"
+                    zoroastrianDay = "10"
                 Case 23, 53, 89, 119, 149, 179, 209, 239, 269, 299, 329, 359
-                    namehariena = "11"
+                    zoroastrianDay = "11"
                 Case 24, 54, 90, 120, 150, 180, 210, 240, 270, 300, 330, 360
-                    namehariena = "12"
+                    zoroastrianDay = "12"
                 Case 25, 55, 91, 121, 151, 181, 211, 241, 271, 301, 331, 361
-                    namehariena = "13"
+                    zoroastrianDay = "13"
                 Case 26, 56, 92, 122, 152, 182, 212, 242, 272, 302, 332, 362
-                    namehariena = "14"
+                    zoroastrianDay = "14"
                 Case 27, 57, 93, 123, 153, 183, 213, 243, 273, 303, 333, 363
-                    namehariena = "15 "
+                    zoroastrianDay = "15 "
                 Case 28, 58, 94, 124, 154, 184, 214, 244, 274, 304, 334, 364
-                    namehariena = "16"
+                    zoroastrianDay = "16"
                 Case 29, 59, 95, 125, 155, 185, 215, 245, 275, 305, 335, 365
-                    namehariena = "17 "
+                    zoroastrianDay = "17 "
                 Case 0, 30, 60, 96, 126, 156, 186, 216, 246, 276, 306, 336
-                    namehariena = "18 "
+                    zoroastrianDay = "18 "
                 Case 1, 31, 61, 97, 127, 157, 187, 217, 247, 277, 307, 337
-                    namehariena = "19 "
+                    zoroastrianDay = "19 "
                 Case 2, 32, 62, 98, 128, 158, 188, 218, 248, 278, 308, 338
-                    namehariena = "20 "
+                    zoroastrianDay = "20 "
                 Case 3, 33, 63, 99, 129, 159, 189, 219, 249, 279, 309, 339
-                    namehariena = "21 "
+                    zoroastrianDay = "21 "
                 Case 4, 34, 64, 100, 130, 160, 190, 220, 250, 280, 310, 340
-                    namehariena = "22 "
+                    zoroastrianDay = "22 "
                 Case 5, 35, 65, 101, 131, 161, 191, 221, 251, 281, 311, 341
-                    namehariena = "23 "
+                    zoroastrianDay = "23 "
                 Case 6, 36, 66, 102, 132, 162, 192, 222, 252, 282, 312, 342
-                    namehariena = "24 "
+                    zoroastrianDay = "24 "
                 Case 7, 37, 67, 103, 133, 163, 193, 223, 253, 283, 313, 343
-                    namehariena = "25 "
+                    zoroastrianDay = "25 "
                 Case 8, 38, 68, 104, 134, 164, 194, 224, 254, 284, 314, 344
-                    namehariena = "26 "
+                    zoroastrianDay = "26 "
                 Case 9, 39, 69, 105, 135, 165, 195, 225, 255, 285, 315, 345
-                    namehariena = "27 "
+                    zoroastrianDay = "27 "
                 Case 10, 40, 70, 106, 136, 166, 196, 226, 256, 286, 316, 346
-                    namehariena = "28 "
+                    zoroastrianDay = "28 "
                 Case 11, 41, 71, 107, 137, 167, 197, 227, 257, 287, 317, 347
-                    namehariena = "29"
+                    zoroastrianDay = "29"
                 Case 12, 42, 72, 108, 138, 168, 198, 228, 258, 288, 318, 348
-                    namehariena = "30"
+                    zoroastrianDay = "30"
                 Case 73
-                    namehariena = "01"
+                    zoroastrianDay = "01"
                 Case 74
-                    namehariena = "02"
+                    zoroastrianDay = "02"
                 Case 75
-                    namehariena = "03"
+                    zoroastrianDay = "03"
                 Case 76
-                    namehariena = "04"
+                    zoroastrianDay = "04"
                 Case 77
-                    namehariena = "05"
+                    zoroastrianDay = "05"
                 Case 78
-                    namehariena = "06"
+                    zoroastrianDay = "06"
             End Select
         Else
             Select Case Today.DayOfYear
                 Case 80 To 109
-                    namemaheena = "01"
-                    namerooz = "01"
+                    zoroastrianMonth = "01"
+                    zoroastrianMonthEnglish = "01"
                 Case 110 To 139
-                    namemaheena = "02"
-                    namerooz = "02"
+                    zoroastrianMonth = "02"
+                    zoroastrianMonthEnglish = "02"
                 Case 140 To 169
-                    namemaheena = "03"
-                    namerooz = "03"
+                    zoroastrianMonth = "03"
+                    zoroastrianMonthEnglish = "03"
                 Case 170 To 199
-                    namemaheena = "04"
-                    namerooz = "04"
+                    zoroastrianMonth = "04"
+                    zoroastrianMonthEnglish = "04"
                 Case 200 To 229
-                    namemaheena = "05"
-                    namerooz = "05"
+                    zoroastrianMonth = "05"
+                    zoroastrianMonthEnglish = "05"
                 Case 230 To 259
-                    namemaheena = "06"
-                    namerooz = "06"
+                    zoroastrianMonth = "06"
+                    zoroastrianMonthEnglish = "06"
                 Case 260 To 289
-                    namemaheena = "07"
-                    namerooz = "07"
+                    zoroastrianMonth = "07"
+                    zoroastrianMonthEnglish = "07"
                 Case 290 To 319
-                    namemaheena = "08"
-                    namerooz = "08"
+                    zoroastrianMonth = "08"
+                    zoroastrianMonthEnglish = "08"
                 Case 320 To 349
-                    namemaheena = "09"
-                    namerooz = "09"
+                    zoroastrianMonth = "09"
+                    zoroastrianMonthEnglish = "09"
                 Case 1 To 14
-                    namemaheena = "10"
-                    namerooz = "10"
+                    zoroastrianMonth = "10"
+                    zoroastrianMonthEnglish = "10"
 
                 Case 350 To 366
-                    namemaheena = "10"
-                    namerooz = "10"
+                    zoroastrianMonth = "10"
+                    zoroastrianMonthEnglish = "10"
 
 
                 Case 15 To 44
-                    namemaheena = "11"
-                    namerooz = "11"
+                    zoroastrianMonth = "11"
+                    zoroastrianMonthEnglish = "11"
                 Case 45 To 74
-                    namemaheena = "12"
-                    namerooz = "12"
+                    zoroastrianMonth = "12"
+                    zoroastrianMonthEnglish = "12"
                 ' As above, 80 to 85 are taken by the earlier 80 To 109 case, so Panje covers 75
                 ' to 79.
                 Case 75 To 85
-                    namemaheena = "پنجه"
-                    namerooz = "Panje"
+                    zoroastrianMonth = "پنجه"
+                    zoroastrianMonthEnglish = "Panje"
             End Select
             Select Case Today.DayOfYear - 1
                 Case 14, 44, 79, 109, 139, 169, 199, 229, 259, 289, 319, 349
-                    namehariena = "01 "
+                    zoroastrianDay = "01 "
                 Case 15, 45, 80, 110, 140, 170, 200, 230, 260, 290, 320, 350
-                    namehariena = "02 "
+                    zoroastrianDay = "02 "
                 Case 16, 46, 81, 111, 141, 171, 201, 231, 261, 291, 321, 351
-                    namehariena = "03 "
+                    zoroastrianDay = "03 "
                 Case 17, 47, 82, 112, 142, 172, 202, 232, 262, 292, 322, 352
-                    namehariena = "04 "
+                    zoroastrianDay = "04 "
                 Case 18, 48, 83, 113, 143, 173, 203, 233, 263, 293, 323, 353
-                    namehariena = "05 "
+                    zoroastrianDay = "05 "
                 Case 19, 49, 84, 114, 144, 174, 204, 234, 264, 294, 324, 354
-                    namehariena = "06 "
+                    zoroastrianDay = "06 "
                 Case 20, 50, 85, 115, 145, 175, 205, 235, 265, 295, 325, 355
-                    namehariena = "07 "
+                    zoroastrianDay = "07 "
                 Case 21, 51, 86, 116, 146, 176, 206, 236, 266, 296, 326, 356
-                    namehariena = "08 "
+                    zoroastrianDay = "08 "
                 Case 22, 52, 87, 117, 147, 177, 207, 237, 267, 297, 327, 357
-                    namehariena = "09 "
+                    zoroastrianDay = "09 "
                 Case 23, 53, 88, 118, 148, 178, 208, 238, 268, 298, 328, 358
-                    namehariena = "10"
+                    zoroastrianDay = "10"
                 Case 24, 54, 89, 119, 149, 179, 209, 239, 269, 299, 329, 359
-                    namehariena = "11"
+                    zoroastrianDay = "11"
                 Case 25, 55, 90, 120, 150, 180, 210, 240, 270, 300, 330, 360
-                    namehariena = "12"
+                    zoroastrianDay = "12"
                 Case 26, 56, 91, 121, 151, 181, 211, 241, 271, 301, 331, 361
-                    namehariena = "13"
+                    zoroastrianDay = "13"
                 Case 27, 57, 92, 122, 152, 182, 212, 242, 272, 302, 332, 362
-                    namehariena = "14"
+                    zoroastrianDay = "14"
                 Case 28, 58, 93, 123, 153, 183, 213, 243, 273, 303, 333, 363
-                    namehariena = "15 "
+                    zoroastrianDay = "15 "
                 Case 29, 59, 94, 124, 154, 184, 214, 244, 274, 304, 334, 364
-                    namehariena = "16"
+                    zoroastrianDay = "16"
                 Case 0, 30, 60, 95, 125, 155, 185, 215, 245, 275, 305, 335, 365
-                    namehariena = "17 "
+                    zoroastrianDay = "17 "
                 Case 1, 31, 61, 96, 126, 156, 186, 216, 246, 276, 306, 336
-                    namehariena = "18 "
+                    zoroastrianDay = "18 "
                 Case 2, 32, 62, 97, 127, 157, 187, 217, 247, 277, 307, 337
-                    namehariena = "19 "
+                    zoroastrianDay = "19 "
                 Case 3, 33, 63, 98, 128, 158, 188, 218, 248, 278, 308, 338
-                    namehariena = "20 "
+                    zoroastrianDay = "20 "
                 Case 4, 34, 64, 99, 129, 159, 189, 219, 249, 279, 309, 339
-                    namehariena = "21 "
+                    zoroastrianDay = "21 "
                 Case 5, 35, 65, 100, 130, 160, 190, 220, 250, 280, 310, 340
-                    namehariena = "22 "
+                    zoroastrianDay = "22 "
                 Case 6, 36, 66, 101, 131, 161, 191, 221, 251, 281, 311, 341
-                    namehariena = "23 "
+                    zoroastrianDay = "23 "
                 Case 7, 37, 67, 102, 132, 162, 192, 222, 252, 282, 312, 342
-                    namehariena = "24 "
+                    zoroastrianDay = "24 "
                 Case 8, 38, 68, 103, 133, 163, 193, 223, 253, 283, 313, 343
-                    namehariena = "25 "
+                    zoroastrianDay = "25 "
                 Case 9, 39, 69, 104, 134, 164, 194, 224, 254, 284, 314, 344
-                    namehariena = "26 "
+                    zoroastrianDay = "26 "
                 Case 10, 40, 70, 105, 135, 165, 195, 225, 255, 285, 315, 345
-                    namehariena = "27 "
+                    zoroastrianDay = "27 "
                 Case 11, 41, 71, 106, 136, 166, 196, 226, 256, 286, 316, 346
-                    namehariena = "28 "
+                    zoroastrianDay = "28 "
                 Case 12, 42, 72, 107, 137, 167, 197, 227, 257, 287, 317, 347
-                    namehariena = "29"
+                    zoroastrianDay = "29"
                 Case 13, 43, 73, 108, 138, 168, 198, 228, 258, 288, 318, 348
-                    namehariena = "30"
+                    zoroastrianDay = "30"
                 Case 74
-                    namehariena = "01"
+                    zoroastrianDay = "01"
                 Case 75
-                    namehariena = "02"
+                    zoroastrianDay = "02"
                 Case 76
-                    namehariena = "03"
+                    zoroastrianDay = "03"
                 Case 77
-                    namehariena = "04"
+                    zoroastrianDay = "04"
                 Case 78
-                    namehariena = "05"
+                    zoroastrianDay = "05"
 
             End Select
         End If
         '''''''''''''''''''''''چاپ روز هفته'''''''''''
-        Dim rooz As String
-        rooz = ""
+        Dim weekdayEnglish As String
+        weekdayEnglish = ""
         Select Case Today.DayOfWeek
             Case DayOfWeek.Sunday
-                rooz = "Sunday"
+                weekdayEnglish = "Sunday"
             Case DayOfWeek.Monday
-                rooz = "Monday"
+                weekdayEnglish = "Monday"
             Case DayOfWeek.Tuesday
-                rooz = "Tuesday"
+                weekdayEnglish = "Tuesday"
             Case DayOfWeek.Wednesday
-                rooz = "Wednesday"
+                weekdayEnglish = "Wednesday"
             Case DayOfWeek.Thursday
-                rooz = "Thursday"
+                weekdayEnglish = "Thursday"
             Case DayOfWeek.Friday
-                rooz = "Friday"
+                weekdayEnglish = "Friday"
             Case DayOfWeek.Saturday
-                rooz = "Saturday"
+                weekdayEnglish = "Saturday"
         End Select
         '''''''''''''''''''''''''''''زبان'''''''''''''''''''''''''''
         If EnglishToolStripMenuItem.Checked = True Then
 
             ' English replaces the Persian weekday pair in Label10 with the English weekday name.
-            Label10.Text = rooz
+            Label10.Text = weekdayEnglish
             ' Zoroastrian date as day / month / year. For example, DayOfYear 80 in 2025 gives "01
             ' ", "01" and 3763. Label2 is set earlier in this method.
-            Label5.Text = namehariena & " / " & namerooz & " / " & Label2.Text
+            Label5.Text = zoroastrianDay & " / " & zoroastrianMonthEnglish & " / " & Label2.Text
 
         Else
 
-            Label5.Text = namehariena & " / " & namemaheena & " / " & Label2.Text
-            Label10.Text = Chaharom & " " & namehari
+            Label5.Text = zoroastrianDay & " / " & zoroastrianMonth & " / " & Label2.Text
+            Label10.Text = planetaryDay & " " & weekdayPersian
         End If
         '''''''''''''''''''''''''''''''رنگ'''''''''''''''''''''''''''
         If Me.BackColor = Color.Red Then
@@ -1299,10 +1298,10 @@ Partial Public Class Form1
             Label11.ForeColor = Color.Red
         End If
         'For Change Language To English
-        Dim namehar, nameroozfa As String
-        namehar = ""
-        nameroozfa = ""
-        namerooze = ""
+        Dim monthNameEnglish, dayNameEnglish As String
+        monthNameEnglish = ""
+        dayNameEnglish = ""
+        feastEnglish = ""
 
         ' Translates Label6, Label3 and Label4 into Latin spellings and switches the menu, about
         ' and settings texts to English. The check is repeated on every tick, so toggling the menu
@@ -1319,160 +1318,160 @@ Partial Public Class Form1
             ' edited without the matching case here, English shows an empty feast row.
             Select Case Label6.Text
                 Case "نـَبــُر"
-                    namerooze = "Nabor"
+                    feastEnglish = "Nabor"
                 Case "فروردینگان"
-                    namerooze = "Farvardin-gan"
+                    feastEnglish = "Farvardin-gan"
                 Case "اَردیبهشتگان"
-                    namerooze = "Ardibehesht-gan"
+                    feastEnglish = "Ardibehesht-gan"
                 Case "خوردادگان"
-                    namerooze = "Khourdad-gan"
+                    feastEnglish = "Khourdad-gan"
                 Case "تیرگان"
-                    namerooze = "Tir-gan"
+                    feastEnglish = "Tir-gan"
                 Case "اَمردادگان"
-                    namerooze = "Amordad-gan"
+                    feastEnglish = "Amordad-gan"
                 Case "شهریورگان"
-                    namerooze = "Shahrivargan"
+                    feastEnglish = "Shahrivargan"
                 Case "مهرگان"
-                    namerooze = "Mehrgan"
+                    feastEnglish = "Mehrgan"
                 Case "آبانگان"
-                    namerooze = "Abangan"
+                    feastEnglish = "Abangan"
                 Case "آذرگان"
-                    namerooze = "Azargan"
+                    feastEnglish = "Azargan"
                 Case "دیگان"
-                    namerooze = "Deygan"
+                    feastEnglish = "Deygan"
                 Case "بهمنگان - نـَبـُر"
-                    namerooze = "Nabor" & vbCrLf & "Bahmangan"
+                    feastEnglish = "Nabor" & vbCrLf & "Bahmangan"
                 Case "اسپندگان"
-                    namerooze = "Esphandgan"
+                    feastEnglish = "Esphandgan"
                 Case "نوروز", "نوروز "
-                    namerooze = "Nowruz"
+                    feastEnglish = "Nowruz"
                 Case "نوروز - نـَبـُر"
-                    namerooze = "Nabor" & vbCrLf & "Nowruz"
+                    feastEnglish = "Nabor" & vbCrLf & "Nowruz"
                 Case Else
-                    namerooze = ""
+                    feastEnglish = ""
             End Select
             ' Farvardin is matched in two spellings because the Else year branch writes it into
             ' Label3 with a leading space. As with the block above, any edit to a Persian month
             ' literal has to be repeated here.
             Select Case Label3.Text
                 Case "فروردین", " فروردین"
-                    namehar = "Farvardin"
+                    monthNameEnglish = "Farvardin"
                 Case "اَردیبهشت"
-                    namehar = "Ardibehesht"
+                    monthNameEnglish = "Ardibehesht"
                 Case "خورداد"
-                    namehar = "Khourdad"
+                    monthNameEnglish = "Khourdad"
                 Case "تیر"
-                    namehar = "Tir"
+                    monthNameEnglish = "Tir"
                 Case "اَمرداد"
-                    namehar = "Amordad"
+                    monthNameEnglish = "Amordad"
                 Case "شهریور"
-                    namehar = "Shahrivar"
+                    monthNameEnglish = "Shahrivar"
                 Case "مهر"
-                    namehar = "Mehr"
+                    monthNameEnglish = "Mehr"
                 Case "آبان"
-                    namehar = "Aban"
+                    monthNameEnglish = "Aban"
                 Case "آذر"
-                    namehar = "Azar"
+                    monthNameEnglish = "Azar"
                 Case "دی"
-                    namehar = "Dey"
+                    monthNameEnglish = "Dey"
                 Case "بهمن"
-                    namehar = "Bahman"
+                    monthNameEnglish = "Bahman"
                 Case "اسپند"
-                    namehar = "Esphand"
+                    monthNameEnglish = "Esphand"
                 Case "پنجه"
-                    namehar = "Panje"
+                    monthNameEnglish = "Panje"
             End Select
             ' Label4 holds the day name written by the tables above on this same tick, so each
-            ' case must match those literals exactly. An unmatched name leaves nameroozfa empty,
+            ' case must match those literals exactly. An unmatched name leaves dayNameEnglish empty,
             ' and Label7 then starts with "-".
             Select Case Label4.Text
                 Case "اورمزد"
-                    nameroozfa = "Ourmazd"
+                    dayNameEnglish = "Ourmazd"
                 Case "وَهمَن"
-                    nameroozfa = "Vahman"
+                    dayNameEnglish = "Vahman"
                 Case "اَردیبهشت"
-                    nameroozfa = "Ardibehesht"
+                    dayNameEnglish = "Ardibehesht"
                 Case "شهریور"
-                    nameroozfa = "Shahrivar"
+                    dayNameEnglish = "Shahrivar"
                 Case "سپندارمزد"
-                    nameroozfa = "Sepandarmazd"
+                    dayNameEnglish = "Sepandarmazd"
                 Case "خورداد"
-                    nameroozfa = "Khourdad"
+                    dayNameEnglish = "Khourdad"
                 Case "اَمرداد"
-                    nameroozfa = "Amordad"
+                    dayNameEnglish = "Amordad"
                 Case "دی به آذر"
-                    nameroozfa = "Dey be Azar"
+                    dayNameEnglish = "Dey be Azar"
                 Case "آذر"
-                    nameroozfa = "Azar"
+                    dayNameEnglish = "Azar"
                 Case "آبان"
-                    nameroozfa = "Aban"
+                    dayNameEnglish = "Aban"
                 Case "خور"
-                    nameroozfa = "Khour"
+                    dayNameEnglish = "Khour"
                 Case "ماه"
-                    nameroozfa = "Maah"
+                    dayNameEnglish = "Maah"
                 Case "تیر"
-                    nameroozfa = "Tir"
+                    dayNameEnglish = "Tir"
                 Case "گوش"
-                    nameroozfa = "Goush"
+                    dayNameEnglish = "Goush"
                 Case "دی به مهر"
-                    nameroozfa = "Dey be Mehr"
+                    dayNameEnglish = "Dey be Mehr"
                 Case "مهر"
-                    nameroozfa = "Mehr"
+                    dayNameEnglish = "Mehr"
                 Case "سروش"
-                    nameroozfa = "Soroush"
+                    dayNameEnglish = "Soroush"
                 Case "رشن"
-                    nameroozfa = "Rashn"
+                    dayNameEnglish = "Rashn"
                 Case "فروردین"
-                    nameroozfa = "Farvardin"
+                    dayNameEnglish = "Farvardin"
                 Case "وَرهرام"
-                    nameroozfa = "Varahraam"
+                    dayNameEnglish = "Varahraam"
                 Case "رام"
-                    nameroozfa = "Raam"
+                    dayNameEnglish = "Raam"
                 Case "باد"
-                    nameroozfa = "Baad"
+                    dayNameEnglish = "Baad"
                 Case "دی به دین"
-                    nameroozfa = "Dey be Din"
+                    dayNameEnglish = "Dey be Din"
                 Case "دین"
-                    nameroozfa = "Din"
+                    dayNameEnglish = "Din"
                 Case "اَرد"
-                    nameroozfa = "Ard"
+                    dayNameEnglish = "Ard"
                 Case "اَشتاد"
-                    nameroozfa = "Ashtaad"
+                    dayNameEnglish = "Ashtaad"
                 Case "آسمان"
-                    nameroozfa = "Aseman"
+                    dayNameEnglish = "Aseman"
                 Case "زامیاد"
-                    nameroozfa = "Zamyad"
+                    dayNameEnglish = "Zamyad"
                 Case "مانتره سپند"
-                    nameroozfa = "Manthresphand"
+                    dayNameEnglish = "Manthresphand"
                 Case "انارام"
-                    nameroozfa = "Anaram"
+                    dayNameEnglish = "Anaram"
                 Case "اَهـنـوَد"
-                    nameroozfa = "Ahnavad"
+                    dayNameEnglish = "Ahnavad"
                 Case "اَشــتَـوَد"
-                    nameroozfa = "Ashtavad"
+                    dayNameEnglish = "Ashtavad"
                 Case "سِـپـَنـتـمـَد"
-                    nameroozfa = "Sepantamad"
+                    dayNameEnglish = "Sepantamad"
                 Case "وهو خـشَـتره"
-                    nameroozfa = "Vahovakhashatra"
+                    dayNameEnglish = "Vahovakhashatra"
                 Case "وهیشتوایش"
-                    nameroozfa = "Vahishtavish"
+                    dayNameEnglish = "Vahishtavish"
                 Case "اَوُرداد"
-                    nameroozfa = "Avordad"
+                    dayNameEnglish = "Avordad"
             End Select
-            ' Label6 is rebuilt in Persian from nabor and malef on every tick before this line, so
+            ' Label6 is rebuilt in Persian from nabor and feast on every tick before this line, so
             ' this translation never reads its own English output. The height and visibility steps
             ' above were already decided from the Persian text, before this assignment.
-            Label6.Text = namerooze
+            Label6.Text = feastEnglish
 
             ' On these days the year is left off Label7. In the Mod 4 = 1 branch every one of them
             ' is a day Label4 names Manthresphand, for example DayOfYear 42, day 29 of the month
             ' that starts at 14. The same day numbers are used in both year branches.
             If Today.DayOfYear = 42 Or Today.DayOfYear = 72 Or Today.DayOfYear = 138 Or Today.DayOfYear = 168 Or Today.DayOfYear = 198 Or Today.DayOfYear = 228 Or Today.DayOfYear = 258 Or Today.DayOfYear = 288 Or Today.DayOfYear = 318 Or Today.DayOfYear = 348 Or Today.DayOfYear = 12 Or Today.DayOfYear = 108 Then
-                Label7.Text = nameroozfa & "-" & namehar
+                Label7.Text = dayNameEnglish & "-" & monthNameEnglish
 
             Else
 
-                Label7.Text = nameroozfa & "-" & namehar & "-" & Label2.Text
+                Label7.Text = dayNameEnglish & "-" & monthNameEnglish & "-" & Label2.Text
             End If
             ' No zero padding, so 9:05:03 shows as " 9: 5: 3".
             Label1.Text = Str(TimeOfDay.Hour) & ":" & Str(TimeOfDay.Minute) & ":" & Str(TimeOfDay.Second)
