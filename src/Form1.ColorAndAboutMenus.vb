@@ -57,7 +57,7 @@ Partial Public Class Form1
         FileClose(1)
     End Sub
 
-    Private Sub بدونزمینهToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles بدونزمینهToolStripMenuItem.Click
+    Private Sub خاکستریToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles خاکستریToolStripMenuItem3.Click
         Me.BackColor = Color.Gray
         FileOpen(1, "backcolor.sor", OpenMode.Append)
         PrintLine(1, Me.BackColor.ToArgb)

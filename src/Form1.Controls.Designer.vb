@@ -45,7 +45,7 @@ Partial Class Form1
     Friend WithEvents قرمزToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents آبیToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents زردToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents بدونزمینهToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents خاکستریToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents بدونزمینهToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents سفیدToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents سیاهToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem

@@ -10,7 +10,7 @@ Partial Class Form1
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.Label1 = New System.Windows.Forms.Label()
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LanguageToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PersianToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EnglishToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
@@ -22,7 +22,7 @@ Partial Class Form1
         Me.قرمزToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.آبیToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.زردToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.بدونزمینهToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.خاکستریToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
         Me.انتخابدستیToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.بدونزمینهToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.تغییررنگنوشتههاToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -106,17 +106,17 @@ Partial Class Form1
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem4, Me.ToolStripSeparator4, Me.تغییررنگزمینهToolStripMenuItem, Me.تغییررنگنوشتههاToolStripMenuItem, Me.ToolStripSeparator5, Me.گاهشمارماهانهToolStripMenuItem, Me.خامهToolStripMenuItem, Me.تنظیماتToolStripMenuItem, Me.دربارهToolStripMenuItem1, Me.ToolStripSeparator6, Me.خروجToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LanguageToolStripMenuItem, Me.ToolStripSeparator4, Me.تغییررنگزمینهToolStripMenuItem, Me.تغییررنگنوشتههاToolStripMenuItem, Me.ToolStripSeparator5, Me.گاهشمارماهانهToolStripMenuItem, Me.خامهToolStripMenuItem, Me.تنظیماتToolStripMenuItem, Me.دربارهToolStripMenuItem1, Me.ToolStripSeparator6, Me.خروجToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.ShowImageMargin = False
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(135, 198)
         '
-        'ToolStripMenuItem4
+        'LanguageToolStripMenuItem
         '
-        Me.ToolStripMenuItem4.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PersianToolStripMenuItem, Me.EnglishToolStripMenuItem})
-        Me.ToolStripMenuItem4.Name = "ToolStripMenuItem4"
-        Me.ToolStripMenuItem4.Size = New System.Drawing.Size(134, 22)
-        Me.ToolStripMenuItem4.Text = "Language  زبان  "
+        Me.LanguageToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PersianToolStripMenuItem, Me.EnglishToolStripMenuItem})
+        Me.LanguageToolStripMenuItem.Name = "LanguageToolStripMenuItem"
+        Me.LanguageToolStripMenuItem.Size = New System.Drawing.Size(134, 22)
+        Me.LanguageToolStripMenuItem.Text = "Language  زبان  "
         '
         'PersianToolStripMenuItem
         '
@@ -140,7 +140,7 @@ Partial Class Form1
         'تغییررنگزمینهToolStripMenuItem
         '
         Me.تغییررنگزمینهToolStripMenuItem.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.تغییررنگزمینهToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.سفیدToolStripMenuItem3, Me.سیاهToolStripMenuItem2, Me.سبزToolStripMenuItem2, Me.بنفشToolStripMenuItem2, Me.قرمزToolStripMenuItem2, Me.آبیToolStripMenuItem2, Me.زردToolStripMenuItem2, Me.بدونزمینهToolStripMenuItem, Me.انتخابدستیToolStripMenuItem1, Me.بدونزمینهToolStripMenuItem1})
+        Me.تغییررنگزمینهToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.سفیدToolStripMenuItem3, Me.سیاهToolStripMenuItem2, Me.سبزToolStripMenuItem2, Me.بنفشToolStripMenuItem2, Me.قرمزToolStripMenuItem2, Me.آبیToolStripMenuItem2, Me.زردToolStripMenuItem2, Me.خاکستریToolStripMenuItem3, Me.انتخابدستیToolStripMenuItem1, Me.بدونزمینهToolStripMenuItem1})
         Me.تغییررنگزمینهToolStripMenuItem.Name = "تغییررنگزمینهToolStripMenuItem"
         Me.تغییررنگزمینهToolStripMenuItem.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.تغییررنگزمینهToolStripMenuItem.ShowShortcutKeys = False
@@ -196,12 +196,12 @@ Partial Class Form1
         Me.زردToolStripMenuItem2.Size = New System.Drawing.Size(135, 22)
         Me.زردToolStripMenuItem2.Text = "زرد"
         '
-        'بدونزمینهToolStripMenuItem
+        'خاکستریToolStripMenuItem3
         '
-        Me.بدونزمینهToolStripMenuItem.Image = My.Resources.Resources.gray
-        Me.بدونزمینهToolStripMenuItem.Name = "بدونزمینهToolStripMenuItem"
-        Me.بدونزمینهToolStripMenuItem.Size = New System.Drawing.Size(135, 22)
-        Me.بدونزمینهToolStripMenuItem.Text = "خاکستری"
+        Me.خاکستریToolStripMenuItem3.Image = My.Resources.Resources.gray
+        Me.خاکستریToolStripMenuItem3.Name = "خاکستریToolStripMenuItem3"
+        Me.خاکستریToolStripMenuItem3.Size = New System.Drawing.Size(135, 22)
+        Me.خاکستریToolStripMenuItem3.Text = "خاکستری"
         '
         'انتخابدستیToolStripMenuItem1
         '

@@ -1524,7 +1524,7 @@ Partial Public Class Form1
             خاکستریToolStripMenuItem2.Text = "Gray"
             انتخابدستیToolStripMenuItem.Text = "Manual Selection"
             انتخابدستیToolStripMenuItem1.Text = "Manual Selection"
-            بدونزمینهToolStripMenuItem.Text = "Gray"
+            خاکستریToolStripMenuItem3.Text = "Gray"
             بدونزمینهToolStripMenuItem1.Text = "Transparent"
             خامهToolStripMenuItem.Text = "Change Fonts"
             گاهشمارماهانهToolStripMenuItem.Text = "Monthly Calendar"
@@ -1619,7 +1619,7 @@ Partial Public Class Form1
 
             انتخابدستیToolStripMenuItem.Text = "انتخاب دستی"
             انتخابدستیToolStripMenuItem1.Text = "انتخاب دستی"
-            بدونزمینهToolStripMenuItem.Text = "خاکستری"
+            خاکستریToolStripMenuItem3.Text = "خاکستری"
             بدونزمینهToolStripMenuItem1.Text = "بدون زمینه"
             خامهToolStripMenuItem.Text = "دگرگونی خامه"
 
