@@ -68,7 +68,7 @@ Partial Public Class Form1
         While Not EOF(1)
             ' The stored integer is a packed ARGB value, alpha byte included. Only the last line
             ' takes effect.
-            BackColor = (System.Drawing.Color.FromArgb(CInt(Val(LineInput(1)))))
+            BackColor = Color.FromArgb(CInt(Val(LineInput(1))))
         End While
         FileClose(1)
 
@@ -76,7 +76,7 @@ Partial Public Class Form1
         'Forecolor
         FileOpen(2, "forecolor.sor", OpenMode.Input, OpenAccess.Read)
         While Not EOF(2)
-            ForeColor = (System.Drawing.Color.FromArgb(CInt(Val(LineInput(2)))))
+            ForeColor = Color.FromArgb(CInt(Val(LineInput(2))))
 
 
         End While
